@@ -167,9 +167,12 @@ Public Class Form1
     End Sub
 
     Private Sub SaveRecordToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveRecordToolStripMenuItem.Click
-        If Label4.Text <> "0" Then SaveFileDialog1.ShowDialog()
+        If Label4.Text <> "0" AndAlso SaveFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
+            Dim s As New IO.StreamWriter(SaveFileDialog1.FileName)
+            s.Write(Label4.Text)
+            s.Close()
+        End If
         If Label4.Text = "0" Then MsgBox("Error!!!")
-        Label4.Text = SaveFileDialog1.FileName
     End Sub
 
     Private Sub LoadRecordToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LoadRecordToolStripMenuItem.Click
