@@ -142,6 +142,7 @@ Public Class Form1
         ' The timer is stopped before the message box below. A WinForms timer keeps ticking while
         ' a modal box is open, and further ticks would push the bar below zero.
         If Label3.Text = "0" Then Timer9.Enabled = False
+        If Label3.Text = "0" Then PauseToolStripMenuItem.Enabled = False
         ' Colours change only on exact values. This works because the value drops by exactly one
         ' per tick, so each threshold is hit once.
         If ProgressBar1.Value = 5 Then ProgressBar1.ForeColor = Color.Red

@@ -97,7 +97,8 @@ Public Class GameTests
                 Next
                 form.Label2.Text = score
                 Assert.Equal({"You score " & score}, Answer(Sub() CallProtected(form.Timer9, "OnTick", EventArgs.Empty)))
-                Assert.False(form.Timer9.Enabled Or form.PictureBox1.Visible Or form.PictureBox2.Visible)
+                Assert.False(form.Timer9.Enabled Or form.PictureBox1.Visible Or form.PictureBox2.Visible Or
+                             form.PauseToolStripMenuItem.Enabled)
                 Assert.Equal("105", form.Label4.Text)
             Next
         End Using
