@@ -35,7 +35,7 @@ Partial Class Form1
         Me.SaveRecordToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ExitToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.LevelToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.EasToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.EasyToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.NormalToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.HardToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.AboutToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -158,18 +158,18 @@ Partial Class Form1
         '
         'LevelToolStripMenuItem
         '
-        Me.LevelToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.EasToolStripMenuItem, Me.NormalToolStripMenuItem, Me.HardToolStripMenuItem})
+        Me.LevelToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.EasyToolStripMenuItem, Me.NormalToolStripMenuItem, Me.HardToolStripMenuItem})
         Me.LevelToolStripMenuItem.ForeColor = System.Drawing.Color.Green
         Me.LevelToolStripMenuItem.Name = "LevelToolStripMenuItem"
         Me.LevelToolStripMenuItem.Size = New System.Drawing.Size(45, 20)
         Me.LevelToolStripMenuItem.Text = "Level"
         '
-        'EasToolStripMenuItem
+        'EasyToolStripMenuItem
         '
-        Me.EasToolStripMenuItem.BackColor = System.Drawing.SystemColors.ButtonHighlight
-        Me.EasToolStripMenuItem.Name = "EasToolStripMenuItem"
-        Me.EasToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
-        Me.EasToolStripMenuItem.Text = "Easy"
+        Me.EasyToolStripMenuItem.BackColor = System.Drawing.SystemColors.ButtonHighlight
+        Me.EasyToolStripMenuItem.Name = "EasyToolStripMenuItem"
+        Me.EasyToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
+        Me.EasyToolStripMenuItem.Text = "Easy"
         '
         'NormalToolStripMenuItem
         '
@@ -417,7 +417,7 @@ Partial Class Form1
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
     Friend WithEvents Timer8 As System.Windows.Forms.Timer
     Friend WithEvents LevelToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents EasToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EasyToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents NormalToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents HardToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox

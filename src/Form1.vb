@@ -106,7 +106,7 @@ Public Class Form1
         Timer8.Enabled = True
     End Sub
 
-    Private Sub EasToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EasToolStripMenuItem.Click
+    Private Sub EasyToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EasyToolStripMenuItem.Click
         ' These intervals set how often the aliens jump: Easy 1000 ms, Normal 650 ms, Hard 300 ms.
         ' Before a level is picked, the form's default is 800 ms.
         Timer8.Interval = 1000

@@ -108,7 +108,7 @@ Public Class GameTests
     Public Sub LevelsSetTheJumpInterval()
         Using form As New Aliens.Form1
             Assert.Equal(800, form.Timer8.Interval)
-            form.EasToolStripMenuItem.PerformClick()
+            form.EasyToolStripMenuItem.PerformClick()
             Assert.Equal(1000, form.Timer8.Interval)
             form.NormalToolStripMenuItem.PerformClick()
             Assert.Equal(650, form.Timer8.Interval)
