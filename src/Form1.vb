@@ -134,10 +134,7 @@ Public Class Form1
     ''' so a game lasts about 50 seconds.
     ''' </summary>
     Private Sub Timer9_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer9.Tick
-        Dim I As Integer
-        For I = 1 To 1 Step 1
-            ProgressBar1.Value = ProgressBar1.Value - 1
-        Next
+        ProgressBar1.Value = ProgressBar1.Value - 1
         Label3.Text = Val(Label3.Text) - 1
         ' The timer is stopped before the message box below. A WinForms timer keeps ticking while
         ' a modal box is open, and further ticks would push the bar below zero.
